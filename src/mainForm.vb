@@ -1,0 +1,205 @@
+Imports System.Net
+Public Class mainForm
+
+    Private Sub mainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Empties the ten location labels, including lblIP, but not lblDNSResult, which each DNS
+    ''' search overwrites instead.
+    ''' </summary>
+    Private Sub ClearBoxes()
+        lblCapital.Text = ""
+        lblCity.Text = ""
+        lblCountry.Text = ""
+        lblIP.Text = ""
+        lblLat.Text = ""
+        lblLon.Text = ""
+        lblNat.Text = ""
+        lblProxy.Text = ""
+        lblRegion.Text = ""
+        lblZone.Text = ""
+    End Sub
+
+    Private Sub btnDNSFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDNSFind.Click
+
+        ClearBoxes()        'Clear all existing text.
+
+        Try
+            Dim objHostEntry As IPHostEntry = Dns.GetHostByName(txtDNSFind.Text)
+            Dim aryAddress As IPAddress() = objHostEntry.AddressList
+            ' Only the first resolved address is shown; an empty address list throws here and
+            ' falls through to "None Found".
+            lblDNSResult.Text = (aryAddress(0)).ToString()          'Output the textbox entry as an IP
+        Catch
+            lblDNSResult.Text = "None Found"        'If any errors occur, simply state so in one of the boxes.
+        End Try
+
+    End Sub
+
+    Private Sub btnIPFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIPFind.Click
+
+        ' Clearing first keeps values from the previous IP from showing beside a failed or partial
+        ' new lookup.
+        ClearBoxes()        'Clear all existing text.
+
+        Try
+            If txtIPFind.Text.Length > 0 Then               'If text has been entered...
+
+                Dim SourceString As String = txtIPFind.Text     'Store the entered string as a variable.
+                Dim IPToSplit() As String = SourceString.Split(".")     'Make a string array of the different parts of an IPv4 address.
+
+                If IPToSplit(0) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'Ensure that none of the 4 parts is greater than 255 for an IPv4 address
+                If IPToSplit(1) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+                If IPToSplit(2) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+                If IPToSplit(3) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+
+                Dim URLString As String             'Declare a string to use in the navigation
+
+                URLString = "http://www.geobytes.com/IpLocator.htm?GetLocation&IpAddress=" & txtIPFind.Text       'Create the fully navigable URL based upon the entered IP.
+
+                ' Navigation is asynchronous, so the page is read later by the timer rather than
+                ' here.
+                webBrowserHidden.Navigate(URLString)        'Send the browser control to that IP, to analyze.
+
+                ' The timer fires every 1000 ms until one pass over the page completes.
+                InfoCollector.Start()       'Begin running the InfoCollector Timer event.
+
+            Else
+
+                lblIP.Text = "Invalid IP Address"       'Else, nothing has been entered.
+
+            End If
+
+
+        Catch ex As Exception
+
+            lblIP.Text = "None Found"       'Any catching errors, enter a standard textbox.
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' If the page is not loaded yet, an exception skips Stop, so the timer fires again a second
+    ''' later and retries.
+    ''' </summary>
+    Private Sub InfoCollector_Tick(sender As Object, e As EventArgs) Handles InfoCollector.Tick
+
+        Try
+            Dim hteAreaCodes As HtmlElement             'Declare an HtmlElement which will be used and re-used, while collecting the IP's information
+            Dim HTMLElements As HtmlElementCollection = webBrowserHidden.Document.GetElementsByTagName("input")     'Collect all input elements from the browser's page.
+
+            For Each hteAreaCodes In HTMLElements               'for each of the input elements...
+
+                ' Each label is filled only by an input whose name matches exactly. A field
+                ' missing from the page leaves its label empty from the earlier clear.
+                Dim sAttributes As String = hteAreaCodes.GetAttribute("name").ToString()        'Read the element's name attribute
+
+                If sAttributes = "ro-no_bots_pls13" Then     'If the HTML page features the attribute (And it matches, exactly), then...
+
+                    Dim commentNodes As String = "x"            'Create a string, and define the string as necessary
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblCountry.Text = commentNodes              'Set the String(Defined above) and display it in a selected Label Text-Box
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls15" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblRegion.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls17" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblCity.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls8" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblCapital.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls7" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblNat.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls9" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblZone.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls11" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblProxy.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls10" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblLat.Text = commentNodes
+
+                End If
+
+                If sAttributes = "ro-no_bots_pls19" Then
+
+                    Dim commentNodes As String = "x"
+                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    lblLon.Text = commentNodes
+
+                End If
+
+            Next
+
+            ' Stopping only after a full pass means an exception keeps the timer running.
+            InfoCollector.Stop()        'Stop the InfoCollector Timer
+
+        Catch ex As Exception
+
+            lblIP.Text = "IP Not Found"         'Display an error message
+            ClearBoxes()
+
+        End Try
+
+    End Sub
+
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click       'Exit button for mainForm. Standard closing of an application.
+
+        Application.Exit()
+
+    End Sub
+
+    Private Sub btnAbout_Click(sender As Object, e As EventArgs) Handles btnAbout.Click     'About button for mainForm
+
+        Dim Message, Title As String          'Create two string variables. 
+
+        Message = "Created by Jane Doe" & vbCrLf & "Copyright " & Chr(169)         'Input text into those to variables
+        Message = Message & " Jane Doe 2013"
+        Title = "About"
+
+        MessageBox.Show(Message, Title)         'Display the messagebox. 
+
+    End Sub
+
+End Class
