@@ -83,12 +83,14 @@ Public Class mainForm
     End Sub
 
     ''' <summary>
-    ''' If the page is not loaded yet, an exception skips Stop, so the timer fires again a second
-    ''' later and retries.
+    ''' While the new page is still loading, the tick returns before reading the browser's
+    ''' document (which may still be the previous address's page), so the timer fires again a
+    ''' second later and retries. An exception also skips Stop.
     ''' </summary>
     Private Sub InfoCollector_Tick(sender As Object, e As EventArgs) Handles InfoCollector.Tick
 
         Try
+            If webBrowserHidden.IsBusy Or webBrowserHidden.ReadyState <> WebBrowserReadyState.Complete Then Exit Sub       'Wait until the new page has loaded
             Dim hteAreaCodes As HtmlElement             'Declare an HtmlElement which will be used and re-used, while collecting the IP's information
             Dim HTMLElements As HtmlElementCollection = webBrowserHidden.Document.GetElementsByTagName("input")     'Collect all input elements from the browser's page.
 
@@ -177,8 +179,8 @@ Public Class mainForm
 
         Catch ex As Exception
 
-            lblIP.Text = "IP Not Found"         'Display an error message
             ClearBoxes()
+            lblIP.Text = "IP Not Found"         'Display an error message
 
         End Try
 
