@@ -51,10 +51,11 @@ Public Class mainForm
                 Dim SourceString As String = txtIPFind.Text     'Store the entered string as a variable.
                 Dim IPToSplit() As String = SourceString.Split(".")     'Make a string array of the different parts of an IPv4 address.
 
-                If IPToSplit(0) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'Ensure that none of the 4 parts is greater than 255 for an IPv4 address
-                If IPToSplit(1) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
-                If IPToSplit(2) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
-                If IPToSplit(3) > 255 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+                If IPToSplit.Length > 4 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'An IPv4 address has no more than 4 parts
+                If IPToSplit(0) > 255 Or IPToSplit(0) < 0 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'Ensure that none of the 4 parts is below 0 or greater than 255 for an IPv4 address
+                If IPToSplit(1) > 255 Or IPToSplit(1) < 0 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+                If IPToSplit(2) > 255 Or IPToSplit(2) < 0 Then lblIP.Text = "Invalid IP Address" : Exit Sub
+                If IPToSplit(3) > 255 Or IPToSplit(3) < 0 Then lblIP.Text = "Invalid IP Address" : Exit Sub
 
                 Dim URLString As String             'Declare a string to use in the navigation
 
