@@ -92,83 +92,83 @@ Public Class mainForm
 
         Try
             If webBrowserHidden.IsBusy Or webBrowserHidden.ReadyState <> WebBrowserReadyState.Complete Then Exit Sub       'Wait until the new page has loaded
-            Dim hteAreaCodes As HtmlElement             'Declare an HtmlElement which will be used and re-used, while collecting the IP's information
+            Dim hteInput As HtmlElement             'Declare an HtmlElement which will be used and re-used, while collecting the IP's information
             Dim HTMLElements As HtmlElementCollection = webBrowserHidden.Document.GetElementsByTagName("input")     'Collect all input elements from the browser's page.
 
-            For Each hteAreaCodes In HTMLElements               'for each of the input elements...
+            For Each hteInput In HTMLElements               'for each of the input elements...
 
                 ' Each label is filled only by an input whose name matches exactly. A field
                 ' missing from the page leaves its label empty from the earlier clear.
-                Dim sAttributes As String = hteAreaCodes.GetAttribute("name").ToString()        'Read the element's name attribute
+                Dim sName As String = hteInput.GetAttribute("name").ToString()        'Read the element's name attribute
 
-                If sAttributes = "ro-no_bots_pls13" Then     'If the HTML page features the attribute (And it matches, exactly), then...
+                If sName = "ro-no_bots_pls13" Then     'If the HTML page features the attribute (And it matches, exactly), then...
 
                     Dim commentNodes As String = "x"            'Create a string, and define the string as necessary
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblCountry.Text = commentNodes              'Set the String(Defined above) and display it in a selected Label Text-Box
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls15" Then
+                If sName = "ro-no_bots_pls15" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblRegion.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls17" Then
+                If sName = "ro-no_bots_pls17" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblCity.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls8" Then
+                If sName = "ro-no_bots_pls8" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblCapital.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls7" Then
+                If sName = "ro-no_bots_pls7" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblNat.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls9" Then
+                If sName = "ro-no_bots_pls9" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblZone.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls11" Then
+                If sName = "ro-no_bots_pls11" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblProxy.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls10" Then
+                If sName = "ro-no_bots_pls10" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblLat.Text = commentNodes
 
                 End If
 
-                If sAttributes = "ro-no_bots_pls19" Then
+                If sName = "ro-no_bots_pls19" Then
 
                     Dim commentNodes As String = "x"
-                    commentNodes = hteAreaCodes.GetAttribute("Value")
+                    commentNodes = hteInput.GetAttribute("Value")
                     lblLon.Text = commentNodes
 
                 End If
