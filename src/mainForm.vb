@@ -99,77 +99,59 @@ Public Class mainForm
 
                 ' Each label is filled only by an input whose name matches exactly. A field
                 ' missing from the page leaves its label empty from the earlier clear.
-                Dim sName As String = hteInput.GetAttribute("name").ToString()        'Read the element's name attribute
+                Dim sName As String = hteInput.GetAttribute("name")        'Read the element's name attribute
 
                 If sName = "ro-no_bots_pls13" Then     'If the HTML page features the attribute (And it matches, exactly), then...
 
-                    Dim commentNodes As String = "x"            'Create a string, and define the string as necessary
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblCountry.Text = commentNodes              'Set the String(Defined above) and display it in a selected Label Text-Box
+                    lblCountry.Text = hteInput.GetAttribute("Value")              'Display the element's value in a selected Label Text-Box
 
                 End If
 
                 If sName = "ro-no_bots_pls15" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblRegion.Text = commentNodes
+                    lblRegion.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls17" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblCity.Text = commentNodes
+                    lblCity.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls8" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblCapital.Text = commentNodes
+                    lblCapital.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls7" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblNat.Text = commentNodes
+                    lblNat.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls9" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblZone.Text = commentNodes
+                    lblZone.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls11" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblProxy.Text = commentNodes
+                    lblProxy.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls10" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblLat.Text = commentNodes
+                    lblLat.Text = hteInput.GetAttribute("Value")
 
                 End If
 
                 If sName = "ro-no_bots_pls19" Then
 
-                    Dim commentNodes As String = "x"
-                    commentNodes = hteInput.GetAttribute("Value")
-                    lblLon.Text = commentNodes
+                    lblLon.Text = hteInput.GetAttribute("Value")
 
                 End If
 
