@@ -32,7 +32,7 @@ Public Class mainForm
             Dim aryAddress As IPAddress() = objHostEntry.AddressList
             ' Only the first resolved address is shown; an empty address list throws here and
             ' falls through to "None Found".
-            lblDNSResult.Text = (aryAddress(0)).ToString()          'Output the textbox entry as an IP
+            lblDNSResult.Text = aryAddress(0).ToString()          'Output the textbox entry as an IP
         Catch
             lblDNSResult.Text = "None Found"        'If any errors occur, simply state so in one of the boxes.
         End Try
@@ -48,8 +48,7 @@ Public Class mainForm
         Try
             If txtIPFind.Text.Length > 0 Then               'If text has been entered...
 
-                Dim SourceString As String = txtIPFind.Text     'Store the entered string as a variable.
-                Dim IPToSplit() As String = SourceString.Split(".")     'Make a string array of the different parts of an IPv4 address.
+                Dim IPToSplit() As String = txtIPFind.Text.Split(".")     'Make a string array of the different parts of the entered IPv4 address.
 
                 If IPToSplit.Length > 4 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'An IPv4 address has no more than 4 parts
                 If IPToSplit(0) > 255 Or IPToSplit(0) < 0 Then lblIP.Text = "Invalid IP Address" : Exit Sub      'Ensure that none of the 4 parts is below 0 or greater than 255 for an IPv4 address
